@@ -1,0 +1,10 @@
+''' <summary>
+''' The OK button's Cancel DialogResult closes this dialog when shown with ShowDialog.
+''' </summary>
+Public NotInheritable Class InsertManual
+
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
+End Class

@@ -11,24 +11,26 @@ Public Class TutorialTests
         Assert.False(label.Bounds.IntersectsWith(ok.Bounds), "the text runs into the OK button")
     End Sub
 
-    <Fact>
-    Public Sub StandardInsertClosesOnOKWhenModeless()
-        Using dialog As New StudioInjector.insertstandard()
+    ' Shown modeless, a dialog closes through its OK button's Click handler.
+    Private Shared Sub AssertClosesOnOKWhenModeless(dialog As Form, label As Label, ok As Button, insertKind As String)
+        Using dialog
             dialog.Show()
-            AssertOpened(dialog, dialog.InsertStandardLabel, dialog.InsertStandardOK, "Standard Insert")
-            dialog.InsertStandardOK.PerformClick()
+            AssertOpened(dialog, label, ok, insertKind)
+            ok.PerformClick()
             Assert.True(dialog.IsDisposed)
         End Using
     End Sub
 
     <Fact>
+    Public Sub StandardInsertClosesOnOKWhenModeless()
+        Dim dialog As New StudioInjector.insertstandard()
+        AssertClosesOnOKWhenModeless(dialog, dialog.InsertStandardLabel, dialog.InsertStandardOK, "Standard Insert")
+    End Sub
+
+    <Fact>
     Public Sub ExistingInsertClosesOnOKWhenModeless()
-        Using dialog As New StudioInjector.insertexist()
-            dialog.Show()
-            AssertOpened(dialog, dialog.InsertExistLabel, dialog.InsertStandardOK, "Existing Insert")
-            dialog.InsertStandardOK.PerformClick()
-            Assert.True(dialog.IsDisposed)
-        End Using
+        Dim dialog As New StudioInjector.insertexist()
+        AssertClosesOnOKWhenModeless(dialog, dialog.InsertExistLabel, dialog.InsertStandardOK, "Existing Insert")
     End Sub
 
     <Fact>

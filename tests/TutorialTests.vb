@@ -34,6 +34,12 @@ Public Class TutorialTests
     End Sub
 
     <Fact>
+    Public Sub LoadedInsertClosesOnOKWhenModeless()
+        Dim dialog As New StudioInjector.InsertManual()
+        AssertClosesOnOKWhenModeless(dialog, dialog.InsertStandardLabel, dialog.OKButton, "Loaded Insert")
+    End Sub
+
+    <Fact>
     Public Sub LoadedInsertReturnsCancelOnOKUnderShowDialog()
         Using dialog As New StudioInjector.InsertManual()
             AddHandler dialog.Shown, Sub() dialog.OKButton.PerformClick()

@@ -24,7 +24,7 @@ Partial Class InsertManual
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(InsertManual))
         Me.OKButton = New System.Windows.Forms.Button()
-        Me.InsertStandardLabel = New System.Windows.Forms.Label()
+        Me.InsertManualLabel = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'OKButton
@@ -37,21 +37,21 @@ Partial Class InsertManual
         Me.OKButton.TabIndex = 1
         Me.OKButton.Text = "&OK"
         '
-        'InsertStandardLabel
+        'InsertManualLabel
         '
-        Me.InsertStandardLabel.AutoSize = True
-        Me.InsertStandardLabel.Location = New System.Drawing.Point(10, 9)
-        Me.InsertStandardLabel.Name = "InsertStandardLabel"
-        Me.InsertStandardLabel.Size = New System.Drawing.Size(219, 143)
-        Me.InsertStandardLabel.TabIndex = 2
-        Me.InsertStandardLabel.Text = resources.GetString("InsertStandardLabel.Text")
+        Me.InsertManualLabel.AutoSize = True
+        Me.InsertManualLabel.Location = New System.Drawing.Point(10, 9)
+        Me.InsertManualLabel.Name = "InsertManualLabel"
+        Me.InsertManualLabel.Size = New System.Drawing.Size(219, 143)
+        Me.InsertManualLabel.TabIndex = 2
+        Me.InsertManualLabel.Text = resources.GetString("InsertManualLabel.Text")
         '
         'InsertManual
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(288, 187)
-        Me.Controls.Add(Me.InsertStandardLabel)
+        Me.Controls.Add(Me.InsertManualLabel)
         Me.Controls.Add(Me.OKButton)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
@@ -66,6 +66,6 @@ Partial Class InsertManual
 
     End Sub
     Friend WithEvents OKButton As System.Windows.Forms.Button
-    Friend WithEvents InsertStandardLabel As System.Windows.Forms.Label
+    Friend WithEvents InsertManualLabel As System.Windows.Forms.Label
 
 End Class

@@ -23,19 +23,19 @@ Partial Class insertexist
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(insertexist))
-        Me.InsertStandardOK = New System.Windows.Forms.Button()
+        Me.InsertExistOK = New System.Windows.Forms.Button()
         Me.InsertExistLabel = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'InsertStandardOK
+        'InsertExistOK
         '
-        Me.InsertStandardOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.InsertStandardOK.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.InsertStandardOK.Location = New System.Drawing.Point(201, 164)
-        Me.InsertStandardOK.Name = "InsertStandardOK"
-        Me.InsertStandardOK.Size = New System.Drawing.Size(75, 23)
-        Me.InsertStandardOK.TabIndex = 0
-        Me.InsertStandardOK.Text = "&OK"
+        Me.InsertExistOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.InsertExistOK.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.InsertExistOK.Location = New System.Drawing.Point(201, 164)
+        Me.InsertExistOK.Name = "InsertExistOK"
+        Me.InsertExistOK.Size = New System.Drawing.Size(75, 23)
+        Me.InsertExistOK.TabIndex = 0
+        Me.InsertExistOK.Text = "&OK"
         '
         'InsertExistLabel
         '
@@ -50,10 +50,10 @@ Partial Class insertexist
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.CancelButton = Me.InsertStandardOK
+        Me.CancelButton = Me.InsertExistOK
         Me.ClientSize = New System.Drawing.Size(288, 199)
         Me.Controls.Add(Me.InsertExistLabel)
-        Me.Controls.Add(Me.InsertStandardOK)
+        Me.Controls.Add(Me.InsertExistOK)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -66,6 +66,6 @@ Partial Class insertexist
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents InsertStandardOK As System.Windows.Forms.Button
+    Friend WithEvents InsertExistOK As System.Windows.Forms.Button
     Friend WithEvents InsertExistLabel As System.Windows.Forms.Label
 End Class

@@ -30,13 +30,13 @@ Public Class TutorialTests
     <Fact>
     Public Sub ExistingInsertClosesOnOKWhenModeless()
         Dim dialog As New StudioInjector.insertexist()
-        AssertClosesOnOKWhenModeless(dialog, dialog.InsertExistLabel, dialog.InsertStandardOK, "Existing Insert")
+        AssertClosesOnOKWhenModeless(dialog, dialog.InsertExistLabel, dialog.InsertExistOK, "Existing Insert")
     End Sub
 
     <Fact>
     Public Sub LoadedInsertClosesOnOKWhenModeless()
         Dim dialog As New StudioInjector.InsertManual()
-        AssertClosesOnOKWhenModeless(dialog, dialog.InsertStandardLabel, dialog.OKButton, "Loaded Insert")
+        AssertClosesOnOKWhenModeless(dialog, dialog.InsertManualLabel, dialog.OKButton, "Loaded Insert")
     End Sub
 
     <Fact>
@@ -46,7 +46,7 @@ Public Class TutorialTests
             Assert.Equal(DialogResult.Cancel, dialog.ShowDialog())
             Assert.False(dialog.Visible)
             ' Its layout stays as it was shown.
-            AssertOpened(dialog, dialog.InsertStandardLabel, dialog.OKButton, "Loaded Insert")
+            AssertOpened(dialog, dialog.InsertManualLabel, dialog.OKButton, "Loaded Insert")
         End Using
     End Sub
 

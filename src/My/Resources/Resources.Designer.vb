@@ -13,7 +13,7 @@ Namespace My.Resources
         Private resourceCulture As Global.System.Globalization.CultureInfo
 
         '''<summary>
-        '''  Retourne l'instance ResourceManager mise en cache utilisée par cette classe.
+        '''  Returns the cached ResourceManager instance used by this class.
         '''</summary>
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
@@ -27,8 +27,8 @@ Namespace My.Resources
         End Property
 
         '''<summary>
-        '''  Remplace la propriété CurrentUICulture du thread actuel pour toutes
-        '''  les recherches de ressources à l'aide de cette classe de ressource fortement typée.
+        '''  Overrides the current thread's CurrentUICulture property for all
+        '''  resource lookups using this strongly typed resource class.
         '''</summary>
         <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
         Friend Property Culture() As Global.System.Globalization.CultureInfo
